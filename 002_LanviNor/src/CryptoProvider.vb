@@ -1,5 +1,6 @@
 Imports System.Security.Cryptography
 Imports System.Text.Encoding
+Imports Convert = System.Convert
 
 Public Class CryptoProvider
     Private _encType As String = "TripleDES"

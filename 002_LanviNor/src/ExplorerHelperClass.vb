@@ -100,7 +100,7 @@ Public Class ExplorerColWrapper
                 If String.IsNullOrEmpty(CStr(key.GetValue("userID", ""))) AndAlso _
                    String.IsNullOrEmpty(CStr(key.GetValue("userName", ""))) Then
                     Addtrace("UserID is empty. Showing frmCredentials...")
-                    Dim credentialsDlg As New frmCredentials
+                    Dim credentialsDlg As New frmConfiguration
                     If (Not credentialsDlg.ShowDialog() = DialogResult.OK) Then
                         Addtrace("frmCredentials cancelled.")
                         Exit Sub
@@ -191,7 +191,7 @@ Public Class ExplorerColWrapper
                 If String.IsNullOrEmpty(CStr(key.GetValue("userID", ""))) AndAlso _
                    String.IsNullOrEmpty(CStr(key.GetValue("userName", ""))) Then
                     Addtrace("UserID is empty. Showing frmCredentials...")
-                    Dim credentialsDlg As New frmCredentials
+                    Dim credentialsDlg As New frmConfiguration
                     If (Not credentialsDlg.ShowDialog() = DialogResult.OK) Then
                         Addtrace("frmCredentials cancelled.")
                         If (closeOnError) Then

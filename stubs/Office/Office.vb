@@ -1,0 +1,17 @@
+' Stand-in for Office's core types (Microsoft.Office.Core): the ribbon interfaces the add-in
+' implements and calls.
+Namespace Microsoft.Office.Core
+
+    Public Interface IRibbonExtensibility
+        Function GetCustomUI(ByVal RibbonID As String) As String
+    End Interface
+
+    Public Interface IRibbonUI
+        Sub Invalidate()
+    End Interface
+
+    Public Interface IRibbonControl
+        ReadOnly Property Context() As Object
+    End Interface
+
+End Namespace
