@@ -39,6 +39,7 @@ Partial Class frmEula
         Me.txtAgreement.Name = "txtAgreement"
         Me.txtAgreement.ReadOnly = True
         Me.txtAgreement.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtAgreement.TabStop = False
         Me.txtAgreement.Size = New System.Drawing.Size(400, 160)
         Me.txtAgreement.Text = "Dalmevel Extension for Microsoft Outlook is licensed to you under the terms of the Dalmevel license agreement. Choose Accept to agree to those terms and use the extension, or Decline to leave it inactive."
         '

@@ -7,16 +7,8 @@ Imports Xunit
 ''' </summary>
 Public Class SettingsTests
 
-    ' Mono's registry lets go of a key that is open twice as soon as one of the two closes, so
-    ' each step opens and closes the key itself.
-    Private ReadOnly HKCU As String = "HKEY_CURRENT_USER\" & GetRegistryPath()
-
     Public Sub New()
-        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(GetRegistryPath())
-            For Each name As String In key.GetValueNames()
-                key.DeleteValue(name)
-            Next
-        End Using
+        Stored.Clear()
     End Sub
 
     <Fact>
@@ -44,25 +36,25 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub ServerUrlPrefersTheAddressReached()
-        Registry.SetValue(HKCU, "Server", "entered.example")
+        Registry.SetValue(KeyName, "Server", "entered.example")
         Assert.Equal("http://entered.example/services/v1_1/DalmevelPortalUserService", GetServerURL())
-        Registry.SetValue(HKCU, "ServerActual", "http://reached.example/portal/")
+        Registry.SetValue(KeyName, "ServerActual", "http://reached.example/portal/")
         Assert.Equal("http://reached.example/portal/services/v1_1/DalmevelPortalUserService", GetServerURL())
     End Sub
 
     <Fact>
     Public Sub OldAccountValuesMoveToTheNewNamesOnce()
         Dim crypto As New CryptoProvider()
-        Registry.SetValue(HKCU, "userID", crypto.EncryptStringASCII("jsmith"))
-        Registry.SetValue(HKCU, "Password", crypto.EncryptStringASCII("secret"))
+        Registry.SetValue(KeyName, "userID", crypto.EncryptStringASCII("jsmith"))
+        Registry.SetValue(KeyName, "Password", crypto.EncryptStringASCII("secret"))
 
         Assert.Equal("jsmith", GetUserID())
         Assert.Equal("secret", GetPassword())
 
-        Assert.Null(Registry.GetValue(HKCU, "userID", Nothing))
-        Assert.Null(Registry.GetValue(HKCU, "Password", Nothing))
-        Assert.Equal("jsmith", crypto.DecryptStringUTF8(CStr(Registry.GetValue(HKCU, "userName", Nothing))))
-        Assert.Equal("secret", crypto.DecryptStringUTF8(CStr(Registry.GetValue(HKCU, "userPass", Nothing))))
+        Assert.Null(Stored.Value("userID"))
+        Assert.Null(Stored.Value("Password"))
+        Assert.Equal("jsmith", Stored.Decrypted("userName"))
+        Assert.Equal("secret", Stored.Decrypted("userPass"))
         Assert.Equal("jsmith", GetUserID())
     End Sub
 
