@@ -83,21 +83,29 @@ Public Module Stored
 End Module
 
 ''' <summary>
-''' Answers a modal window that the code under test opens on this thread: a timer on the thread
-''' finds the first open form of type T (and title, if given) and hands it to the answer.
+''' Answers a modal window that the code under test opens: a background thread waits for the first
+''' open form of type T (and title, if given) and hands it to the answer on the form's own thread.
 ''' </summary>
 Public Module Modal
 
     Public Sub Answer(Of T As Form)(ByVal answer As Action(Of T), Optional ByVal title As String = Nothing)
-        Dim timer As New Timer() With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim form As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (title Is Nothing OrElse f.Text = title))
-                                   If form IsNot Nothing Then
-                                       timer.Dispose()
-                                       answer(form)
-                                   End If
-                               End Sub
-        timer.Start()
+        Dim watcher As New Threading.Thread(
+            Sub()
+                Dim deadline As Date = Date.Now.AddSeconds(60)
+                While Date.Now < deadline
+                    Threading.Thread.Sleep(100)
+                    Try
+                        Dim form As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (title Is Nothing OrElse f.Text = title))
+                        If form IsNot Nothing Then
+                            form.BeginInvoke(answer, form)
+                            Return
+                        End If
+                    Catch ex As InvalidOperationException
+                    End Try
+                End While
+            End Sub)
+        watcher.IsBackground = True
+        watcher.Start()
     End Sub
 
     ''' <summary>Closes the next message box the add-in shows.</summary>
