@@ -58,4 +58,25 @@ Public Class SettingsTests
         Assert.Equal("jsmith", GetUserID())
     End Sub
 
+    ' Mono keeps HKLM under /etc/mono/registry: the test removes the key it writes there.
+    <Fact>
+    Public Sub MachinePolicyServesWhenTheUserHasNoAccount()
+        Dim machineKey As String = "HKEY_LOCAL_MACHINE\" & GetRegistryPath()
+        Try
+            Registry.SetValue(machineKey, "UserName", "policyuser")
+            Registry.SetValue(machineKey, "Server", "policy.example")
+            Assert.Equal("policyuser", GetUserID())
+            Assert.Equal("policy.example", GetServerAddress())
+
+            Registry.SetValue(machineKey, "useSystemUser", 1)
+            Assert.Equal(Environment.UserName, GetUserID())
+
+            Stored.SetAccount("user.example", "jsmith")
+            Assert.Equal("jsmith", GetUserID())
+            Assert.Equal("user.example", GetServerAddress())
+        Finally
+            Registry.LocalMachine.DeleteSubKeyTree(GetRegistryPath(), False)
+        End Try
+    End Sub
+
 End Class
