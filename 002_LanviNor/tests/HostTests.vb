@@ -163,6 +163,27 @@ Public Class HostTests
     End Sub
 
     <Fact>
+    Public Sub InviteTextFollowsTheRoomSettings()
+        StartPortal()
+        Load()
+        Registry.SetValue(KeyName, "hasScheduledRoom", 1)
+        Registry.SetValue(KeyName, "addPIN", 1)
+        host.Execute("compose")
+        host.Execute("click Mail.Compose InsertMeetingInfo")
+        Assert.Contains("CreateScheduledRoomRequest", portal.Requests)
+        Assert.Matches("^Join my Dalmevel meeting: http://127\.0\.0\.1:\d+/join/\w+\nExtension: 5001\d{4}\nPIN: \d{4}\r\n$", OpenItem().Body)
+
+        Registry.SetValue(KeyName, "preferredRoom", 1)
+        portal.Dispose()
+        portal = New Portal("version=2.3", "scheduledRoom=on", "account=anne|pw|102|5002|Anne's room||")
+        Stored.SetAccount(portal.Address, "anne", "pw")
+        host.Execute("compose")
+        host.Execute("click Mail.Compose InsertMeetingInfo")
+        Assert.Contains("CreateRoomURLRequest", portal.Requests)
+        Assert.Matches("^Join my Dalmevel meeting: http://127\.0\.0\.1:\d+/join/\w+\nExtension: 5002\r\n$", OpenItem().Body)
+    End Sub
+
+    <Fact>
     Public Sub APortalThatRefusesShowsTheFailureAndLeavesTheBody()
         StartPortal("wrong")
         Load()
