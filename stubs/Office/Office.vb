@@ -2,6 +2,7 @@
 ' implements and calls.
 Namespace Microsoft.Office.Core
 
+    <System.Runtime.InteropServices.Guid("000C0396-0000-0000-C000-000000000046")> _
     Public Interface IRibbonExtensibility
         Function GetCustomUI(ByVal RibbonID As String) As String
     End Interface
