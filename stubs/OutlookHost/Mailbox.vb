@@ -66,11 +66,9 @@ Public Class HostApplication
         Return OpenInspector
     End Function
 
-    Public Function OpenExplorer(ByVal folder As String) As HostExplorer
-        Dim explorer As New HostExplorer(Me, Folders(folder))
-        AllExplorers.Open(explorer)
-        Return explorer
-    End Function
+    Public Sub OpenExplorer(ByVal folder As String)
+        AllExplorers.Open(New HostExplorer(Me, Folders(folder)))
+    End Sub
 End Class
 
 Public Class HostExplorers
@@ -215,7 +213,6 @@ Public Class HostRecipients
     Implements Outlook.Recipients
 
     Public ReadOnly Names As New List(Of String)
-    Public Resolved As Boolean
 
     Public Function Add(ByVal Name As String) As Object Implements Outlook.Recipients.Add
         Names.Add(Name)
@@ -223,7 +220,6 @@ Public Class HostRecipients
     End Function
 
     Public Function ResolveAll() As Boolean Implements Outlook.Recipients.ResolveAll
-        Resolved = True
         Return True
     End Function
 
@@ -340,7 +336,7 @@ Public Class HostInspector
 
     Private ReadOnly application As HostApplication
     Public ReadOnly Item As HostItem
-    Public Shown, Closed As Boolean
+    Public Shown As Boolean
     Private ReadOnly document As HostDocument
 
     Public Sub New(ByVal application As HostApplication, ByVal item As HostItem)
@@ -368,7 +364,6 @@ Public Class HostInspector
     End Sub
 
     Public Sub Close(ByVal SaveMode As Outlook.OlInspectorClose) Implements Outlook._Inspector.Close
-        Closed = True
         If application.OpenInspector Is Me Then application.OpenInspector = Nothing
     End Sub
 End Class
