@@ -102,9 +102,11 @@ Public Class ExplorerColWrapper
                     Addtrace("UserID is empty. Showing frmCredentials...")
                     Dim credentialsDlg As New frmConfiguration
                     If (Not credentialsDlg.ShowDialog() = DialogResult.OK) Then
+                        credentialsDlg.Dispose()
                         Addtrace("frmCredentials cancelled.")
                         Exit Sub
                     End If
+                    credentialsDlg.Dispose()
                 End If
             End Using
             Dim appt As Outlook.AppointmentItem = Nothing
@@ -193,6 +195,7 @@ Public Class ExplorerColWrapper
                     Addtrace("UserID is empty. Showing frmCredentials...")
                     Dim credentialsDlg As New frmConfiguration
                     If (Not credentialsDlg.ShowDialog() = DialogResult.OK) Then
+                        credentialsDlg.Dispose()
                         Addtrace("frmCredentials cancelled.")
                         If (closeOnError) Then
                             Addtrace("Closing inspector...")
@@ -200,6 +203,7 @@ Public Class ExplorerColWrapper
                         End If
                         Exit Sub
                     End If
+                    credentialsDlg.Dispose()
                 End If
             End Using
             'Create and show dialog in separate thread
@@ -233,8 +237,8 @@ Public Class ExplorerColWrapper
                         If (regex.Count > 0) Then
                             For Each m As System.Text.RegularExpressions.Match In regex
                                 Dim tmpStr As String = InviteText.Substring(0, InviteText.IndexOf(m.Value))
-                                InviteText = InviteText.Replace(tmpStr, String.Empty)
-                                InviteText = InviteText.Replace(m.Value, String.Empty)
+                                InviteText = InviteText.Remove(0, tmpStr.Length)
+                                InviteText = InviteText.Remove(0, m.Value.Length)
                                 selection.TypeText(tmpStr)
                                 document.Hyperlinks.Add(selection.Range, m.Value, "", "", m.Value, "")
                             Next
@@ -268,6 +272,7 @@ Public Class ExplorerColWrapper
             dlg = New frmWaitDialog(My.Resources.CreatingDalmevelMeeting)
             WaitDlgResult = dlg.ShowDialog(New OutlookWindow)
             InviteText = dlg.InviteText
+            dlg.Dispose()
             Addtrace("Exiting WaitDlgThreadProc")
         Catch thrdExc As Threading.ThreadAbortException
             If (dlg IsNot Nothing) Then

@@ -167,10 +167,12 @@ Public NotInheritable Class ThisAddIn
                 ' declined, later checks in this session go straight to the Else branch without
                 ' asking again.
                 If eulaChecked = False AndAlso eu.ShowDialog(New OutlookWindow) = Windows.Forms.DialogResult.OK Then
+                    eu.Dispose()
                     ' Accepting deletes the value, so neither this check nor the one in
                     ' RequestService shows the agreement again.
                     RegKey.DeleteValue("sinst")
                 Else
+                    eu.Dispose()
                     ' Declining leaves "sinst" in place, so the agreement is asked again next
                     ' time. myApplicationWrapper stays Nothing and the add-in remains inactive.
                     eulaChecked = True
@@ -200,8 +202,10 @@ Public NotInheritable Class ThisAddIn
                 If RegKey.GetValue("sinst", "0").ToString() = "1" Then
                     Dim eu As New frmEula
                     If eulaChecked = False AndAlso eu.ShowDialog(New OutlookWindow) = Windows.Forms.DialogResult.OK Then
+                        eu.Dispose()
                         RegKey.DeleteValue("sinst")
                     Else
+                        eu.Dispose()
                         eulaChecked = True
                         ' After a decline, the base service is returned instead of the custom
                         ' ribbon, so no ribbon UI is added.

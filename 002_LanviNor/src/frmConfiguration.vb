@@ -55,11 +55,13 @@ Public Class frmConfiguration
                     ' Retry returns to the account page with the fields unlocked. Any other answer
                     ' cancels the whole wizard.
                     If frmAuthFailed.ShowDialog(Me) = Windows.Forms.DialogResult.Retry Then
+                        frmAuthFailed.Dispose()
                         Me.Cursor = Cursors.Arrow
                         tblAccountSettings.Enabled = True
                         tblFooter.Enabled = True
                         Return
                     Else
+                        frmAuthFailed.Dispose()
                         Me.DialogResult = Windows.Forms.DialogResult.Cancel
                         Me.Close()
                         Return

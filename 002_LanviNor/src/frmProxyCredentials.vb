@@ -66,6 +66,7 @@ Public Class frmProxyCredentials
 
         'Write saveCredentials to registry
         key.SetValue("saveCredentials", chkSaveCredentials.Checked)
+        key.Close()
 
         'Close the form
 

@@ -160,6 +160,15 @@ Public Class HostTests
         Assert.Equal({"Ann Lee", "Me"}, reply.RecipientNames.Names)
         Assert.StartsWith("Join my Dalmevel meeting: ", reply.Body)
         Assert.Equal("", host.Application.Folders("Inbox").List.Single().Body)
+
+        ' An invite that starts with its link and names it twice.
+        portal.Dispose()
+        portal = New Portal("version=2.3", "invite={0} or open {0}", Portal.Account)
+        Stored.SetAccount(portal.Address, "jsmith", "secret")
+        host.Execute("compose")
+        host.Execute("click Mail.Compose InsertMeetingInfo")
+        Assert.Equal("http://127.0.0.1/join/jsmith or open http://127.0.0.1/join/jsmith" & vbLf & "PIN: 1234" & vbCrLf, OpenItem().Body)
+        Assert.Equal({Tuple.Create(0, 28, "http://127.0.0.1/join/jsmith"), Tuple.Create(37, 28, "http://127.0.0.1/join/jsmith")}, OpenItem().Links)
     End Sub
 
     <Fact>

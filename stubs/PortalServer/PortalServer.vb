@@ -22,6 +22,7 @@ Module Program
     Dim ScheduledRoom As String = Nothing
     Dim ProxyUser As String = Nothing
     Dim ProxyPassword As String = ""
+    Dim Invite As String = "Join my Dalmevel meeting: {0}" & vbLf & "Extension: {1}"
     ReadOnly Accounts As New List(Of Account)
     ReadOnly Random As New Random()
     Dim Address As String
@@ -36,6 +37,7 @@ Module Program
                 Case "scheduledRoom" : ScheduledRoom = value
                 Case "proxyUser" : ProxyUser = value
                 Case "proxyPassword" : ProxyPassword = value
+                Case "invite" : Invite = value
                 Case "account"
                     Dim f As String() = value.Split("|"c)
                     Accounts.Add(New Account With {.User = f(0), .Password = f(1), .EntityID = f(2), .Extension = f(3), .Description = f(4), .RoomURL = f(5), .RoomPIN = f(6)})
@@ -184,7 +186,7 @@ Module Program
     End Function
 
     Function InviteText(ByVal url As String, ByVal extension As String, ByVal pin As String) As String
-        Dim text As String = "Join my Dalmevel meeting: " & url & vbLf & "Extension: " & extension
+        Dim text As String = String.Format(Invite, url, extension)
         Return If(pin = "", text, text & vbLf & "PIN: " & pin)
     End Function
 
