@@ -29,7 +29,7 @@ Public Class ApplicationWrapper
         Addtrace("Entering Application_OptionsPagesAdd")
         Try
 
-            dalmevelOptions.Text = "Dalmevel Extension for Microsoft Outlook"
+            dalmevelOptions.Text = ProductTitle
             Pages.Add(dalmevelOptions, Nothing)
 
             dalmevelOptions = Nothing

@@ -53,7 +53,7 @@ Imports System.Diagnostics
                     ' front of the installer. Otherwise the first msiexec process is used, and its
                     ' handle may be Zero when it has no window.
                     If (Not String.IsNullOrEmpty(p.MainWindowTitle) AndAlso
-                        p.MainWindowTitle.StartsWith("Dalmevel Extension for Microsoft Outlook", StringComparison.OrdinalIgnoreCase)) Then
+                        p.MainWindowTitle.StartsWith(ProductTitle, StringComparison.OrdinalIgnoreCase)) Then
 
                         hWndMSI = p.MainWindowHandle
                         Exit For

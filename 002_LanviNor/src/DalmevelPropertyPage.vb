@@ -27,7 +27,7 @@ Partial Public Class DalmevelPropertyPage
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        lblProductName.Text = lblProductName.Text.Replace("[ProductTitle]", "Dalmevel Extension for Microsoft Outlook")
+        lblProductName.Text = lblProductName.Text.Replace("[ProductTitle]", ProductTitle)
         lblProductVersion.Text = lblProductVersion.Text.Replace("[ProductVersion]", ProductVersion)
         ' Runs after the placeholders are replaced, so it sees the final label texts.
         FixFormLabelTexts(Me)
@@ -192,12 +192,12 @@ Partial Public Class DalmevelPropertyPage
                     ' Recomputes whether the PIN checkbox is enabled using the new
                     ' hasScheduledRoom value.
                     rbPreferredRoom_CheckedChanged(Nothing, Nothing)
-                    MsgBox(My.Resources.AuthSuccess, MsgBoxStyle.Information, "Dalmevel Extension for Microsoft Outlook")
+                    MsgBox(My.Resources.AuthSuccess, MsgBoxStyle.Information, ProductTitle)
                 Else
                     actualServerURL = String.Empty
                     hasScheduledRoom = False
                     ShowSchedulingOptions(False)
-                    MsgBox(dalmevelCalls.LastError, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                    MsgBox(dalmevelCalls.LastError, MsgBoxStyle.Critical, ProductTitle)
                 End If
             End Using
         Catch ex As Exception

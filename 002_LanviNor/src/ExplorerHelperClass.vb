@@ -140,7 +140,7 @@ Public Class ExplorerColWrapper
                     Marshal.ReleaseComObject(folder)
                     folder = Nothing
                 Else
-                    MsgBox(My.Resources.NoDefaultCalendarFolder, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                    MsgBox(My.Resources.NoDefaultCalendarFolder, MsgBoxStyle.Critical, ProductTitle)
                     Exit Sub
                 End If
             End If
@@ -258,7 +258,7 @@ Public Class ExplorerColWrapper
             Else
                 Addtrace("Thread execution took more than 1 minute...")
                 dlgThread.Abort()
-                MessageBox.Show(My.Resources.UnableToRetrieveConferenceInfo, "Dalmevel Extension for Microsoft Outlook", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(My.Resources.UnableToRetrieveConferenceInfo, ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             Addtrace("Exiting ScheduleDalmevelMeeting")
         Catch exc As Exception

@@ -30,7 +30,7 @@ Public Class Ribbon
 
             ' Ribbon IDs not listed above return an empty string, so that window gets no custom
             ' UI. An exception also leaves the string empty.
-            strRibbonXML = strRibbonXML.Replace("{{ProductName}}", "DalmevelConferencing")
+            strRibbonXML = strRibbonXML.Replace("{{ProductName}}", ProductName)
         Catch ex As Exception
             mdlDalmevel.Addtrace("Exception in GetCustomUI - " + ex.ToString)
         End Try
@@ -185,7 +185,7 @@ Public Class Ribbon
 
 #Region "btnGetLabel_Callback"
     Public Function GetCompanyName(ByVal ribbonCtrl As Office.IRibbonControl) As String
-        Return "Dalmevel"
+        Return CompanyName
     End Function
 
     Public Function GetInsertButtonLabel(ByVal ribbonCtrl As Office.IRibbonControl) As String

@@ -224,7 +224,7 @@ Public Class clsDalmevelWebCalls
                                     Else
                                         ' Here Cancel shows a message box and returns False,
                                         ' leaving LastError as it was.
-                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, ProductTitle)
                                         Return False
                                     End If
                                 End If
@@ -308,7 +308,7 @@ Public Class clsDalmevelWebCalls
                                         'Retry login
                                         Continue While
                                     Else
-                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, ProductTitle)
                                         Return False
                                     End If
                                 End If
@@ -377,7 +377,7 @@ Public Class clsDalmevelWebCalls
                                         'Retry login
                                         Continue While
                                     Else
-                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, ProductTitle)
                                         Return False
                                     End If
                                 End If
@@ -438,7 +438,7 @@ Public Class clsDalmevelWebCalls
                                         'Retry login
                                         Continue While
                                     Else
-                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, ProductTitle)
                                         ' Exit While instead of Return because this is a Sub. The
                                         ' Finally still traces the exit.
                                         Exit While
@@ -539,7 +539,7 @@ Public Class clsDalmevelWebCalls
                                             'Retry login
                                             Continue While
                                         Else
-                                            MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                                            MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, ProductTitle)
                                             Return False
                                         End If
                                     End If
@@ -600,7 +600,7 @@ Public Class clsDalmevelWebCalls
                                     If (proxyCreds.ShowDialog() = DialogResult.OK) Then
                                         Continue While
                                     Else
-                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                                        MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, ProductTitle)
                                         ' Cancelling the proxy dialog returns the text "False",
                                         ' not an empty string. It holds no digit, so
                                         ' GetMeetingBody reads it as version 0.0.
@@ -661,7 +661,7 @@ Public Class clsDalmevelWebCalls
                             If (proxyCreds.ShowDialog() = DialogResult.OK) Then
                                 Continue While
                             Else
-                                MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, "Dalmevel Extension for Microsoft Outlook")
+                                MsgBox(My.Resources.ProxyInfoMissing, MsgBoxStyle.Critical, ProductTitle)
                                 Return False
                             End If
                         End If

@@ -16,6 +16,6 @@ Public Class frmAuthFailed
     Private Sub frmAuthFailed_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FixFormLabelTexts(Me)
         ' Set on load, after the designer applied resources, so this replaces any resource title.
-        Me.Text = "Dalmevel Extension for Microsoft Outlook"
+        Me.Text = ProductTitle
     End Sub
 End Class

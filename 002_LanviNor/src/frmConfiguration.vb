@@ -5,7 +5,7 @@ Public Class frmConfiguration
         'Fix the text on controls
         FixFormLabelTexts(Me)
         'Set the proper Product title in the header
-        Me.Text = My.Resources.InstallingProduct.Replace("{ProductTitle}", "Dalmevel Extension for Microsoft Outlook").Replace("{ProductVersion}", Me.ProductVersion)
+        Me.Text = My.Resources.InstallingProduct.Replace("{ProductTitle}", ProductTitle).Replace("{ProductVersion}", Me.ProductVersion)
         cmdBack.Enabled = False
         tblScheduleSettings.Visible = False
         lblTitle.Text = "Setting Up User Account Info"
@@ -126,7 +126,7 @@ Public Class frmConfiguration
                     'User's server has no scheduled room feature
                     cmdNext.Text = "Finish"
                     Me.Update()
-                    MsgBox(My.Resources.ProductConfigured.Replace("{ProductTitle}", "Dalmevel Extension for Microsoft Outlook"), MsgBoxStyle.Information, "Dalmevel Extension for Microsoft Outlook")
+                    MsgBox(My.Resources.ProductConfigured.Replace("{ProductTitle}", ProductTitle), MsgBoxStyle.Information, ProductTitle)
                     ' Without the scheduled-room feature, preferredRoom and addPIN are never
                     ' written.
                     Me.DialogResult = Windows.Forms.DialogResult.OK

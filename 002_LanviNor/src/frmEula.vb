@@ -6,6 +6,6 @@ Public Class frmEula
 
     Private Sub frmEula_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FixFormLabelTexts(Me)
-        Me.Text = "Dalmevel Extension for Microsoft Outlook"
+        Me.Text = ProductTitle
     End Sub
 End Class

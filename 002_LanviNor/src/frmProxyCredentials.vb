@@ -5,7 +5,7 @@ Public Class frmProxyCredentials
         FixFormLabelTexts(Me)
 
         'Set form caption
-        Me.Text = "Dalmevel Extension for Microsoft Outlook"
+        Me.Text = ProductTitle
 
         'Set proxy credentials in the textboxes
         txtUser.Text = GetProxyUserID()

@@ -73,7 +73,7 @@ Public Class frmWaitDialog
             ' the error has been seen.
             Invoke(New ShowMessageBox(AddressOf ShowErrorMessage), New Object() {message})
         Else
-            MessageBox.Show(Me, message, "Dalmevel Extension for Microsoft Outlook", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(Me, message, ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
 
