@@ -32,7 +32,7 @@ Public Class CryptoProvider
         Dim cryptoService As MD5CryptoServiceProvider
 
         Try
-            Dim _mystring As Byte() = ASCII.GetBytes(inputString)
+            Dim inputBytes As Byte() = ASCII.GetBytes(inputString)
 
             Dim objDESprovider As New TripleDESCryptoServiceProvider
 
@@ -43,7 +43,7 @@ Public Class CryptoProvider
 
             Dim objDESencrypter As ICryptoTransform = objDESprovider.CreateEncryptor
 
-            Return Convert.ToBase64String(objDESencrypter.TransformFinalBlock(_mystring, 0, _mystring.Length))
+            Return Convert.ToBase64String(objDESencrypter.TransformFinalBlock(inputBytes, 0, inputBytes.Length))
 
         Catch ex As Exception
             Return String.Empty
@@ -60,7 +60,7 @@ Public Class CryptoProvider
         Dim cryptoService As MD5CryptoServiceProvider
 
         Try
-            Dim _mystring As Byte() = UTF8.GetBytes(inputString)
+            Dim inputBytes As Byte() = UTF8.GetBytes(inputString)
 
             Dim objDESprovider As New TripleDESCryptoServiceProvider
 
@@ -71,7 +71,7 @@ Public Class CryptoProvider
 
             Dim objDESencrypter As ICryptoTransform = objDESprovider.CreateEncryptor
 
-            Return Convert.ToBase64String(objDESencrypter.TransformFinalBlock(_mystring, 0, _mystring.Length))
+            Return Convert.ToBase64String(objDESencrypter.TransformFinalBlock(inputBytes, 0, inputBytes.Length))
 
         Catch ex As Exception
             Return String.Empty
@@ -90,7 +90,7 @@ Public Class CryptoProvider
         Dim cryptoService As MD5CryptoServiceProvider
 
         Try
-            Dim _mystring As Byte() = Convert.FromBase64String(inputString)
+            Dim inputBytes As Byte() = Convert.FromBase64String(inputString)
 
             Dim objDESprovider As New TripleDESCryptoServiceProvider
 
@@ -101,7 +101,7 @@ Public Class CryptoProvider
 
             Dim transform As ICryptoTransform = objDESprovider.CreateDecryptor
 
-            Return ASCII.GetString(transform.TransformFinalBlock(_mystring, 0, _mystring.Length))
+            Return ASCII.GetString(transform.TransformFinalBlock(inputBytes, 0, inputBytes.Length))
 
         Catch ex As Exception
             Return String.Empty
@@ -119,7 +119,7 @@ Public Class CryptoProvider
         Dim cryptoService As MD5CryptoServiceProvider
 
         Try
-            Dim _mystring As Byte() = Convert.FromBase64String(inputString)
+            Dim inputBytes As Byte() = Convert.FromBase64String(inputString)
 
             Dim objDESprovider As New TripleDESCryptoServiceProvider
 
@@ -130,7 +130,7 @@ Public Class CryptoProvider
 
             Dim transform As ICryptoTransform = objDESprovider.CreateDecryptor
 
-            Return UTF8.GetString(transform.TransformFinalBlock(_mystring, 0, _mystring.Length))
+            Return UTF8.GetString(transform.TransformFinalBlock(inputBytes, 0, inputBytes.Length))
 
         Catch ex As Exception
             Return String.Empty

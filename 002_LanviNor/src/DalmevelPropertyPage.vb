@@ -86,7 +86,7 @@ Partial Public Class DalmevelPropertyPage
     Public Sub GetPageInfo(ByRef HelpFile As String, ByRef HelpContext As Integer) Implements Microsoft.Office.Interop.Outlook.PropertyPage.GetPageInfo
     End Sub
 
-    Private Sub VideoPropertyPage_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub DalmevelPropertyPage_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         myPropSite = Nothing
     End Sub
 

@@ -20,11 +20,11 @@ Public Class DalmevelRibbon
         Dim stream As Stream
         Dim streamReader As StreamReader
 
-        Dim ExeMode As Integer = Globals.ThisAddIn.Application.LanguageSettings.LanguageID(MsoAppLanguageID.msoLanguageIDUI)
+        Dim languageID As Integer = Globals.ThisAddIn.Application.LanguageSettings.LanguageID(MsoAppLanguageID.msoLanguageIDUI)
         ' The resource name is the UI language ID appended to "LanviNor.ribbon.xml", e.g. 1033
         ' gives "LanviNor.ribbon.xml1033". A language with no matching resource yields Nothing
         ' here, and the StreamReader constructor then throws.
-        stream = Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream("LanviNor.ribbon.xml" & ExeMode)
+        stream = Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream("LanviNor.ribbon.xml" & languageID)
         streamReader = New System.IO.StreamReader(stream)
         ribbonXml = streamReader.ReadToEnd()
         streamReader.Close()

@@ -23,7 +23,7 @@ Public Class ExplorerWrapperCollection : Inherits System.Collections.DictionaryB
 
     End Property
 
-    Public ReadOnly Property keys() As ICollection
+    Public ReadOnly Property Values() As ICollection
         Get
             Return Dictionary.Values
         End Get
@@ -233,13 +233,13 @@ Public Class ExplorerColWrapper
                             document.Unprotect()
                         End If
                         Dim selection As Word.Selection = document.Application.Selection
-                        Dim regex As System.Text.RegularExpressions.MatchCollection = System.Text.RegularExpressions.Regex.Matches(InviteText, "(http|https):\/\/[\w\-_]+(\.[\w\-_]+)+([\w\-\.,@?^=%&amp;:/~\+#]*[\w\-\@?^=%&amp;/~\+#])")
-                        If (regex.Count > 0) Then
-                            For Each m As System.Text.RegularExpressions.Match In regex
-                                Dim tmpStr As String = InviteText.Substring(0, InviteText.IndexOf(m.Value))
-                                InviteText = InviteText.Remove(0, tmpStr.Length)
+                        Dim matches As System.Text.RegularExpressions.MatchCollection = System.Text.RegularExpressions.Regex.Matches(InviteText, "(http|https):\/\/[\w\-_]+(\.[\w\-_]+)+([\w\-\.,@?^=%&amp;:/~\+#]*[\w\-\@?^=%&amp;/~\+#])")
+                        If (matches.Count > 0) Then
+                            For Each m As System.Text.RegularExpressions.Match In matches
+                                Dim textBeforeLink As String = InviteText.Substring(0, InviteText.IndexOf(m.Value))
+                                InviteText = InviteText.Remove(0, textBeforeLink.Length)
                                 InviteText = InviteText.Remove(0, m.Value.Length)
-                                selection.TypeText(tmpStr)
+                                selection.TypeText(textBeforeLink)
                                 document.Hyperlinks.Add(selection.Range, m.Value, "", "", m.Value, "")
                             Next
                             selection.TypeText(InviteText + vbCrLf)

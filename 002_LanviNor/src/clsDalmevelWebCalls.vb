@@ -48,9 +48,9 @@ Public Class clsDalmevelWebCalls
                     ' With PreAuthenticate set, the credentials go out with later requests to this
                     ' URI without waiting for a new challenge.
                     ObjService.PreAuthenticate = True
-                    ObjService.proxyUserID = GetProxyUserID()
-                    ObjService.proxyPassword = GetProxyPassword()
-                    Dim response As NewDalmevelWebReference.logInResponse = ObjService.logIn(New NewDalmevelWebReference.logInRequest)
+                    ObjService.ProxyUserID = GetProxyUserID()
+                    ObjService.ProxyPassword = GetProxyPassword()
+                    Dim response As NewDalmevelWebReference.LogInResponse = ObjService.logIn(New NewDalmevelWebReference.LogInRequest)
                     If (Not response Is Nothing) Then
                         Addtrace("Response received")
                         Me.Pak = response.pak
@@ -186,8 +186,8 @@ Public Class clsDalmevelWebCalls
                 ObjService.Url = uriBuilder.Uri.ToString
                 ObjService.Credentials = New NetworkCredential(userID, password, uriBuilder.Uri.ToString)
                 ObjService.PreAuthenticate = True
-                ObjService.proxyUserID = GetProxyUserID()
-                ObjService.proxyPassword = GetProxyPassword()
+                ObjService.ProxyUserID = GetProxyUserID()
+                ObjService.ProxyPassword = GetProxyPassword()
                 Dim response As NewDalmevelWebReference.PortalFeature() = ObjService.getPortalFeatures(New Object())
                 If (Not response Is Nothing) Then
                     ' The first feature named ScheduledRoom, compared ignoring case, decides the
@@ -270,8 +270,8 @@ Public Class clsDalmevelWebCalls
                 If (password Is Nothing) Then password = GetPassword()
                 ObjService.Url = uriBuilder.Uri.ToString
                 ObjService.Credentials = New NetworkCredential(userID, password, uriBuilder.Uri.ToString)
-                ObjService.proxyUserID = GetProxyUserID()
-                ObjService.proxyPassword = GetProxyPassword()
+                ObjService.ProxyUserID = GetProxyUserID()
+                ObjService.ProxyPassword = GetProxyPassword()
                 ObjService.PreAuthenticate = True
                 Dim response As NewDalmevelWebReference.MyAccountResponse = ObjService.myAccount(New NewDalmevelWebReference.MyAccountRequest())
                 If (Not response Is Nothing) Then
@@ -345,16 +345,16 @@ Public Class clsDalmevelWebCalls
         While (True)
             Try
                 ObjService.Credentials = New NetworkCredential(GetUserID(), GetPassword(), GetServerURL())
-                ObjService.proxyUserID = GetProxyUserID()
-                ObjService.proxyPassword = GetProxyPassword()
+                ObjService.ProxyUserID = GetProxyUserID()
+                ObjService.ProxyPassword = GetProxyPassword()
                 ObjService.PreAuthenticate = True
-                Dim createScheduledRoomRequest1 = New NewDalmevelWebReference.CreateScheduledRoomRequest
-                createScheduledRoomRequest1.setPIN = addPIN
+                Dim request As New NewDalmevelWebReference.CreateScheduledRoomRequest
+                request.setPIN = addPIN
                 ' The generated proxy sends setPIN only when setPINSpecified is True. Without this
                 ' line a False value would be left out of the request instead of being sent as
                 ' False.
-                createScheduledRoomRequest1.setPINSpecified = True
-                Dim response As NewDalmevelWebReference.CreateScheduledRoomResponse = ObjService.createScheduledRoom(createScheduledRoomRequest1)
+                request.setPINSpecified = True
+                Dim response As NewDalmevelWebReference.CreateScheduledRoomResponse = ObjService.createScheduledRoom(request)
                 If (Not response Is Nothing) Then
                     Addtrace("Response received")
                     Me.BodyText = response.inviteContent
@@ -415,8 +415,8 @@ Public Class clsDalmevelWebCalls
             Try
                 ObjService.Credentials = New NetworkCredential(GetUserID(), GetPassword(), GetServerURL())
                 ObjService.PreAuthenticate = True
-                ObjService.proxyUserID = GetProxyUserID()
-                ObjService.proxyPassword = GetProxyPassword()
+                ObjService.ProxyUserID = GetProxyUserID()
+                ObjService.ProxyPassword = GetProxyPassword()
                 Dim request As New NewDalmevelWebReference.CreateRoomURLRequest
                 request.roomID = Me.EntityID
                 Dim response As NewDalmevelWebReference.CreateRoomURLResponse = ObjService.createRoomURL(request)
@@ -519,8 +519,8 @@ Public Class clsDalmevelWebCalls
                 Try
                     ObjService.Credentials = New NetworkCredential(GetUserID(), GetPassword(), GetServerURL())
                     ObjService.PreAuthenticate = True
-                    ObjService.proxyUserID = GetProxyUserID()
-                    ObjService.proxyPassword = GetProxyPassword()
+                    ObjService.ProxyUserID = GetProxyUserID()
+                    ObjService.ProxyPassword = GetProxyPassword()
                     ' The older path reads the text from invite_content.ajax under the server URL.
                     ' An empty or missing body counts as failure without setting LastError.
                     Me.BodyText = ObjService.GetMeetingBody(GetServerURL() & "/ui/invite_content.ajax")
@@ -578,8 +578,8 @@ Public Class clsDalmevelWebCalls
             Try
                 ObjService.Credentials = New NetworkCredential(GetUserID(), GetPassword(), GetServerURL())
                 ObjService.PreAuthenticate = True
-                ObjService.proxyUserID = GetProxyUserID()
-                ObjService.proxyPassword = GetProxyPassword()
+                ObjService.ProxyUserID = GetProxyUserID()
+                ObjService.ProxyPassword = GetProxyPassword()
                 Addtrace("Calling webservice method getPortalVersion")
                 Dim response As NewDalmevelWebReference.GetPortalVersionResponse = ObjService.getPortalVersion(New NewDalmevelWebReference.GetPortalVersionRequest())
                 If (Not response Is Nothing) Then
@@ -638,8 +638,8 @@ Public Class clsDalmevelWebCalls
             Try
                 ObjService.Credentials = New NetworkCredential(GetUserID(), GetPassword(), GetServerURL())
                 ObjService.PreAuthenticate = True
-                ObjService.proxyUserID = GetProxyUserID()
-                ObjService.proxyPassword = GetProxyPassword()
+                ObjService.ProxyUserID = GetProxyUserID()
+                ObjService.ProxyPassword = GetProxyPassword()
                 Addtrace("Calling webservice method getInviteContent")
                 Dim response As NewDalmevelWebReference.GetInviteContentResponse = ObjService.getInviteContent(New NewDalmevelWebReference.GetInviteContentRequest())
                 If (Not response Is Nothing) Then
