@@ -4,7 +4,7 @@ Imports stdole
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Represents a class that translates from System.Draw.Image -> stdole.IPictureDisp
+''' Represents a class that translates from System.Drawing.Image -> stdole.IPictureDisp
 ''' </summary>
 Friend Class ConvertImage
     Inherits AxHost
@@ -14,11 +14,10 @@ Friend Class ConvertImage
     ''' <summary>
     ''' Convert bitmap and active picture object
     ''' </summary>
-    ''' <paramname="image">The image</param>
+    ''' <param name="image">The image</param>
     ''' <returns>The converted IPictureDisp object</returns>
     Public Shared Function Convert(ByVal Image As Image) As stdole.IPictureDisp
-        Dim iPictureDisp As stdole.IPictureDisp = CType(GetIPictureFromPicture(Image), stdole.IPictureDisp)
-        Return iPictureDisp
+        Return CType(GetIPictureFromPicture(Image), stdole.IPictureDisp)
     End Function
     Private Const vbGuidOfStdOlePicture As String = "59EE46BA-677D-4d20-BF10-8D8067CB8B32"
 End Class

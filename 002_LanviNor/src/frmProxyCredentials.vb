@@ -23,7 +23,7 @@ Public Class frmProxyCredentials
         'Are we here because user auth has failed?
         If (Not String.IsNullOrEmpty(txtUser.Text)) Then
 
-            lblTop.Text = My.Resources.Resources.AuthFailed & vbCrLf & lblTop.Text
+            lblTop.Text = My.Resources.AuthFailed & vbCrLf & lblTop.Text
 
         End If
     End Sub

@@ -101,9 +101,9 @@ Public Class frmWaitDialog
                     Using key As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey(GetRegistryPath)
                         ' Missing values count as 0. The room flags are on for any nonzero value,
                         ' but addPIN only for exactly 1.
-                        hasScheduledRoom = If(Convert.ToInt32(key.GetValue("hasScheduledRoom", 0)) <> 0, True, False)
-                        preferredRoom = If(Convert.ToInt32(key.GetValue("preferredRoom", 0)) <> 0, True, False)
-                        addPIN = If(Convert.ToInt32(key.GetValue("addPIN", 0)) = 1, True, False)
+                        hasScheduledRoom = Convert.ToInt32(key.GetValue("hasScheduledRoom", 0)) <> 0
+                        preferredRoom = Convert.ToInt32(key.GetValue("preferredRoom", 0)) <> 0
+                        addPIN = Convert.ToInt32(key.GetValue("addPIN", 0)) = 1
                         key.GetValue("ServerActual", "").ToString()
                         'Log in under the current user
                         If String.IsNullOrEmpty(ServerActual) Then
@@ -120,14 +120,14 @@ Public Class frmWaitDialog
                 If preferredRoom OrElse hasScheduledRoom = False Then
 
                     If client.GetAccountInfo(Nothing, Nothing, Nothing) = False Then
-                        ShowErrorMessage(My.Resources.Resources.ScheduleMeetingFailed)
+                        ShowErrorMessage(My.Resources.ScheduleMeetingFailed)
                         Return False
                     End If
 
                     ' Nothing is treated as an error. An empty string means no room exists yet, so
                     ' one is created and the account info is fetched again.
                     If client.RoomURL Is Nothing Then
-                        ShowErrorMessage(My.Resources.Resources.UnableToRetrieveConferenceInfo)
+                        ShowErrorMessage(My.Resources.UnableToRetrieveConferenceInfo)
                         Return False
                     ElseIf String.IsNullOrEmpty(client.RoomURL) = True Then
                         'Room does not exist so create one
@@ -137,13 +137,13 @@ Public Class frmWaitDialog
 
                         'If we still couldn't find a room then bail
                         If String.IsNullOrEmpty(client.RoomURL) Then
-                            ShowErrorMessage(My.Resources.Resources.UnableToRetrieveConferenceInfo)
+                            ShowErrorMessage(My.Resources.UnableToRetrieveConferenceInfo)
                             Return False
                         End If
                     End If
 
                     If client.GetMeetingBody() = False Then
-                        ShowErrorMessage(My.Resources.Resources.ScheduleMeetingFailed)
+                        ShowErrorMessage(My.Resources.ScheduleMeetingFailed)
                         Return False
                     End If
 
@@ -152,7 +152,7 @@ Public Class frmWaitDialog
                 Else 'Create scheduled room instead
 
                     If client.CreateScheduledRoom(addPIN) = False Then
-                        ShowErrorMessage(My.Resources.Resources.ScheduledRoomIsDisabled)
+                        ShowErrorMessage(My.Resources.ScheduledRoomIsDisabled)
                         Return False
                     End If
 

@@ -41,9 +41,7 @@ Module mdlDalmevel
                 ' Encrypted using HKCU
                 Dim userName As String = regKey.GetValue("userName", String.Empty).ToString()
                 If Not String.IsNullOrEmpty(userName) Then
-                    Dim userCp As New CryptoProvider()
-
-                    Return userCp.DecryptStringUTF8(userName)
+                    Return cp.DecryptStringUTF8(userName)
                 End If
             End Using
 
@@ -96,9 +94,7 @@ Module mdlDalmevel
                 ' Encrypted using HKCU
                 Dim userPass As String = regKey.GetValue("userPass", String.Empty).ToString()
                 If Not String.IsNullOrEmpty(userPass) Then
-                    Dim passCp As New CryptoProvider()
-
-                    Return passCp.DecryptStringUTF8(userPass)
+                    Return cp.DecryptStringUTF8(userPass)
                 End If
 
             End Using
