@@ -299,6 +299,80 @@ Namespace NewDalmevelWebReference
         
         Public Event resumeRecordingCompleted As resumeRecordingCompletedEventHandler
         
+        ''' <summary>
+        ''' A Completed event is raised from its operation's completion handler after an Async call.
+        ''' Calling the synchronous method raises nothing.
+        ''' </summary>
+        Public Event stopRecordingCompleted As stopRecordingCompletedEventHandler
+        
+        Public Event createWebcastURLCompleted As createWebcastURLCompletedEventHandler
+        
+        Public Event createWebcastPINCompleted As createWebcastPINCompletedEventHandler
+        
+        Public Event removeWebcastURLCompleted As removeWebcastURLCompletedEventHandler
+        
+        Public Event removeWebcastPINCompleted As removeWebcastPINCompletedEventHandler
+        
+        Public Event getWebcastURLCompleted As getWebcastURLCompletedEventHandler
+        
+        Public Event getUserNameCompleted As getUserNameCompletedEventHandler
+        
+        Public Event getEntityByRoomKeyCompleted As getEntityByRoomKeyCompletedEventHandler
+        
+        Public Event getInviteContentCompleted As getInviteContentCompletedEventHandler
+        
+        Public Event getRoomProfilesCompleted As getRoomProfilesCompletedEventHandler
+        
+        Public Event getRoomProfileCompleted As getRoomProfileCompletedEventHandler
+        
+        Public Event setRoomProfileCompleted As setRoomProfileCompletedEventHandler
+        
+        Public Event removeRoomProfileCompleted As removeRoomProfileCompletedEventHandler
+        
+        Public Event createModeratorURLCompleted As createModeratorURLCompletedEventHandler
+        
+        Public Event removeModeratorURLCompleted As removeModeratorURLCompletedEventHandler
+        
+        Public Event getModeratorURLCompleted As getModeratorURLCompletedEventHandler
+        
+        Public Event getModeratorURLWithTokenCompleted As getModeratorURLWithTokenCompletedEventHandler
+        
+        Public Event createModeratorPINCompleted As createModeratorPINCompletedEventHandler
+        
+        Public Event removeModeratorPINCompleted As removeModeratorPINCompletedEventHandler
+        
+        Public Event getConferenceIDCompleted As getConferenceIDCompletedEventHandler
+        
+        Public Event generateAuthTokenCompleted As generateAuthTokenCompletedEventHandler
+        
+        Public Event createScheduledRoomCompleted As createScheduledRoomCompletedEventHandler
+        
+        Public Event getPortalFeaturesCompleted As getPortalFeaturesCompletedEventHandler
+        
+        Public Event getActiveSessionsCompleted As getActiveSessionsCompletedEventHandler
+        
+        Public Event logoutAllOtherSessionsCompleted As logoutAllOtherSessionsCompletedEventHandler
+        
+        Public Event disconnectConferenceAllCompleted As disconnectConferenceAllCompletedEventHandler
+        
+        Public Event muteAudioServerAllCompleted As muteAudioServerAllCompletedEventHandler
+        
+        Public Event muteAudioClientAllCompleted As muteAudioClientAllCompletedEventHandler
+        
+        Public Event muteVideoServerAllCompleted As muteVideoServerAllCompletedEventHandler
+        
+        Public Event muteVideoClientAllCompleted As muteVideoClientAllCompletedEventHandler
+        
+        Public Event getOnetimeAccessUrlCompleted As getOnetimeAccessUrlCompletedEventHandler
+        
+        Public Event getRoomAccessOptionsCompleted As getRoomAccessOptionsCompletedEventHandler
+        
+        Public Event getPortalPrefixCompleted As getPortalPrefixCompletedEventHandler
+        
+        Public Event getLoginAndWelcomeBannerCompleted As getLoginAndWelcomeBannerCompletedEventHandler
+        
+        Public Event getUserAccountTypeCompleted As getUserAccountTypeCompletedEventHandler
+        
     End Class
     
 End Namespace

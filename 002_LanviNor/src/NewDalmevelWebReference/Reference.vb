@@ -39,6 +39,27 @@ Namespace NewDalmevelWebReference
         Private getUserAccountTypeOperationCompleted As System.Threading.SendOrPostCallback
         
         ''' <summary>
+        ''' The request is an untyped Object written as the bare body element, as in
+        ''' getPortalFeatures. The reply, however, is a single GetActiveSessionsResponse, not an
+        ''' array.
+        ''' </summary>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getActiveSessions", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        Public Function getActiveSessions(<System.Xml.Serialization.XmlElementAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1")> ByVal GetActiveSessionsRequest As Object) As <System.Xml.Serialization.XmlElementAttribute("GetActiveSessionsResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> GetActiveSessionsResponse
+            ' The single GetActiveSessionsResponse element is at index 0 in bare style.
+            Dim results() As Object = Me.Invoke("getActiveSessions", New Object() {GetActiveSessionsRequest})
+            Return CType(results(0),GetActiveSessionsResponse)
+        End Function
+        
+        ''' <summary>
+        ''' Starts getActiveSessions without blocking, with no user state.
+        ''' </summary>
+        Public Overloads Sub getActiveSessionsAsync(ByVal GetActiveSessionsRequest As Object)
+            ' Nothing is passed as userState, so this call carries no caller key into its
+            ' completion.
+            Me.getActiveSessionsAsync(GetActiveSessionsRequest, Nothing)
+        End Sub
+        
+        ''' <summary>
         ''' Starts the call and returns at once. Completion is posted to the synchronization context
         ''' current at this call, so a call made on the Outlook UI thread raises
         ''' getActiveSessionsCompleted on that thread. A userState other than Nothing must be unique

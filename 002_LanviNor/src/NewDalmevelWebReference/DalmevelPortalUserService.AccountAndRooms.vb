@@ -12,67 +12,6 @@ Namespace NewDalmevelWebReference
     Partial Public Class DalmevelPortalUserService
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        Private Sub OnstartVideoOperationCompleted(ByVal arg As Object)
-            ' With no handler attached the completion is dropped, and so is any error it carries.
-            ' Failures of an async call are only seen by subscribing to stopVideoCompleted and
-            ' checking Error.
-            If (Not (Me.startVideoCompletedEvent) Is Nothing) Then
-                ' The base class always passes InvokeCompletedEventArgs to this callback, so the
-                ' cast cannot fail here. Error, Cancelled and UserState are copied into the typed
-                ' args along with Results.
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent startVideoCompleted(Me, New startVideoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
-        ''' <summary>
-        ''' Literal use means no SOAP encoding attributes are written. The XML shape comes only from
-        ''' the XmlSerializer attributes on the request and response types.
-        ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("stopVideo", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
-        Public Function stopVideo(<System.Xml.Serialization.XmlElementAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1")> ByVal StopVideoRequest As StopVideoRequest) As <System.Xml.Serialization.XmlElementAttribute("StopVideoResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> StopVideoResponse
-            ' Bare parameter style sends the request object as the whole SOAP body element, named
-            ' and namespaced by the XmlElementAttribute on the parameter. The "stopVideo" action
-            ' and the "StopVideoResponse" name and namespace must match the service's WSDL
-            ' exactly, or the call or the reading of the response fails.
-            Dim results() As Object = Me.Invoke("stopVideo", New Object() {StopVideoRequest})
-            ' Invoke blocks the calling thread until the response or Timeout. A SOAP fault
-            ' surfaces as SoapException and a network failure as WebException. Results holds one
-            ' element because Bare style returns a single body part.
-            Return CType(results(0),StopVideoResponse)
-        End Function
-        
-        ''' <summary>
-        ''' A Nothing userState means only one stopVideo call may be pending at a time. A second
-        ''' overlapping call without its own userState object is rejected by the base class with an
-        ''' ArgumentException.
-        ''' </summary>
-        Public Overloads Sub stopVideoAsync(ByVal StopVideoRequest As StopVideoRequest)
-            Me.stopVideoAsync(StopVideoRequest, Nothing)
-        End Sub
-        
-        ''' <summary>
-        ''' The two-argument overload is the one that does the work. The single-argument overload
-        ''' forwards here with userState set to Nothing.
-        ''' </summary>
-        Public Overloads Sub stopVideoAsync(ByVal StopVideoRequest As StopVideoRequest, ByVal userState As Object)
-            If (Me.stopVideoOperationCompleted Is Nothing) Then
-                Me.stopVideoOperationCompleted = AddressOf Me.OnstopVideoOperationCompleted
-            End If
-            ' Completion comes back through the cached callback, posted to the
-            ' SynchronizationContext that was current when this method ran. Started from the
-            ' Outlook UI thread, the completed event therefore runs on that thread. userState
-            ' comes back in the event args and is the key for CancelAsync.
-            Me.InvokeAsync("stopVideo", New Object() {StopVideoRequest}, Me.stopVideoOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OnstopVideoOperationCompleted(ByVal arg As Object)
-            If (Not (Me.stopVideoCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent stopVideoCompleted(Me, New stopVideoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("myAccount", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
         Public Function myAccount(<System.Xml.Serialization.XmlElementAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1")> ByVal MyAccountRequest As MyAccountRequest) As <System.Xml.Serialization.XmlElementAttribute("MyAccountResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> MyAccountResponse
             ' Same blocking Invoke as stopVideo. The response element must be "MyAccountResponse"
@@ -390,34 +329,6 @@ Namespace NewDalmevelWebReference
             If (Not (Me.setMemberModeCompletedEvent) Is Nothing) Then
                 Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
                 RaiseEvent setMemberModeCompleted(Me, New setMemberModeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getRecordingProfiles", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
-        Public Function getRecordingProfiles(<System.Xml.Serialization.XmlElementAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1")> ByVal GetRecordingProfilesRequest As GetRecordingProfilesRequest) As <System.Xml.Serialization.XmlElementAttribute("GetRecordingProfilesResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> GetRecordingProfilesResponse
-            ' This call blocks the caller until the whole profile list is read into a
-            ' GetRecordingProfilesResponse.
-            Dim results() As Object = Me.Invoke("getRecordingProfiles", New Object() {GetRecordingProfilesRequest})
-            Return CType(results(0),GetRecordingProfilesResponse)
-        End Function
-        
-        Public Overloads Sub getRecordingProfilesAsync(ByVal GetRecordingProfilesRequest As GetRecordingProfilesRequest)
-            Me.getRecordingProfilesAsync(GetRecordingProfilesRequest, Nothing)
-        End Sub
-        
-        Public Overloads Sub getRecordingProfilesAsync(ByVal GetRecordingProfilesRequest As GetRecordingProfilesRequest, ByVal userState As Object)
-            If (Me.getRecordingProfilesOperationCompleted Is Nothing) Then
-                Me.getRecordingProfilesOperationCompleted = AddressOf Me.OngetRecordingProfilesOperationCompleted
-            End If
-            ' Only one getRecordingProfiles call may be pending without a distinct userState. The
-            ' list arrives through getRecordingProfilesCompleted.
-            Me.InvokeAsync("getRecordingProfiles", New Object() {GetRecordingProfilesRequest}, Me.getRecordingProfilesOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OngetRecordingProfilesOperationCompleted(ByVal arg As Object)
-            If (Not (Me.getRecordingProfilesCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent getRecordingProfilesCompleted(Me, New getRecordingProfilesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
             End If
         End Sub
         

@@ -12,80 +12,6 @@ Namespace NewDalmevelWebReference
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
         ''' <summary>
-        ''' A Completed event is raised from its operation's completion handler after an Async call.
-        ''' Calling the synchronous method raises nothing.
-        ''' </summary>
-        Public Event stopRecordingCompleted As stopRecordingCompletedEventHandler
-        
-        Public Event createWebcastURLCompleted As createWebcastURLCompletedEventHandler
-        
-        Public Event createWebcastPINCompleted As createWebcastPINCompletedEventHandler
-        
-        Public Event removeWebcastURLCompleted As removeWebcastURLCompletedEventHandler
-        
-        Public Event removeWebcastPINCompleted As removeWebcastPINCompletedEventHandler
-        
-        Public Event getWebcastURLCompleted As getWebcastURLCompletedEventHandler
-        
-        Public Event getUserNameCompleted As getUserNameCompletedEventHandler
-        
-        Public Event getEntityByRoomKeyCompleted As getEntityByRoomKeyCompletedEventHandler
-        
-        Public Event getInviteContentCompleted As getInviteContentCompletedEventHandler
-        
-        Public Event getRoomProfilesCompleted As getRoomProfilesCompletedEventHandler
-        
-        Public Event getRoomProfileCompleted As getRoomProfileCompletedEventHandler
-        
-        Public Event setRoomProfileCompleted As setRoomProfileCompletedEventHandler
-        
-        Public Event removeRoomProfileCompleted As removeRoomProfileCompletedEventHandler
-        
-        Public Event createModeratorURLCompleted As createModeratorURLCompletedEventHandler
-        
-        Public Event removeModeratorURLCompleted As removeModeratorURLCompletedEventHandler
-        
-        Public Event getModeratorURLCompleted As getModeratorURLCompletedEventHandler
-        
-        Public Event getModeratorURLWithTokenCompleted As getModeratorURLWithTokenCompletedEventHandler
-        
-        Public Event createModeratorPINCompleted As createModeratorPINCompletedEventHandler
-        
-        Public Event removeModeratorPINCompleted As removeModeratorPINCompletedEventHandler
-        
-        Public Event getConferenceIDCompleted As getConferenceIDCompletedEventHandler
-        
-        Public Event generateAuthTokenCompleted As generateAuthTokenCompletedEventHandler
-        
-        Public Event createScheduledRoomCompleted As createScheduledRoomCompletedEventHandler
-        
-        Public Event getPortalFeaturesCompleted As getPortalFeaturesCompletedEventHandler
-        
-        Public Event getActiveSessionsCompleted As getActiveSessionsCompletedEventHandler
-        
-        Public Event logoutAllOtherSessionsCompleted As logoutAllOtherSessionsCompletedEventHandler
-        
-        Public Event disconnectConferenceAllCompleted As disconnectConferenceAllCompletedEventHandler
-        
-        Public Event muteAudioServerAllCompleted As muteAudioServerAllCompletedEventHandler
-        
-        Public Event muteAudioClientAllCompleted As muteAudioClientAllCompletedEventHandler
-        
-        Public Event muteVideoServerAllCompleted As muteVideoServerAllCompletedEventHandler
-        
-        Public Event muteVideoClientAllCompleted As muteVideoClientAllCompletedEventHandler
-        
-        Public Event getOnetimeAccessUrlCompleted As getOnetimeAccessUrlCompletedEventHandler
-        
-        Public Event getRoomAccessOptionsCompleted As getRoomAccessOptionsCompletedEventHandler
-        
-        Public Event getPortalPrefixCompleted As getPortalPrefixCompletedEventHandler
-        
-        Public Event getLoginAndWelcomeBannerCompleted As getLoginAndWelcomeBannerCompletedEventHandler
-        
-        Public Event getUserAccountTypeCompleted As getUserAccountTypeCompletedEventHandler
-        
-        ''' <summary>
         ''' With Bare parameter style the request object becomes the whole SOAP body element, so its
         ''' element name and the namespace given here must match the service schema exactly. The
         ''' first argument is sent as the SOAPAction header.
@@ -318,6 +244,184 @@ Namespace NewDalmevelWebReference
         ''' </summary>
         Public Overloads Sub removeFromMyContactsAsync(ByVal RemoveFromMyContactsRequest As RemoveFromMyContactsRequest)
             Me.removeFromMyContactsAsync(RemoveFromMyContactsRequest, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub removeFromMyContactsAsync(ByVal RemoveFromMyContactsRequest As RemoveFromMyContactsRequest, ByVal userState As Object)
+            ' The completion delegate is created on first use and kept in a field. Later calls for
+            ' this operation reuse the same callback and do not allocate a new one.
+            If (Me.removeFromMyContactsOperationCompleted Is Nothing) Then
+                Me.removeFromMyContactsOperationCompleted = AddressOf Me.OnremoveFromMyContactsOperationCompleted
+            End If
+            ' This call returns at once. The reply, a SOAP fault or a transport error reaches the
+            ' caller only through removeFromMyContactsCompleted. userState comes back in the event
+            ' args and is the token CancelAsync takes, so overlapping calls need distinct values
+            ' to be told apart.
+            Me.InvokeAsync("removeFromMyContacts", New Object() {RemoveFromMyContactsRequest}, Me.removeFromMyContactsOperationCompleted, userState)
+        End Sub
+        
+        ''' <summary>
+        ''' Runs when the request finishes, fails or is cancelled. arg is the
+        ''' InvokeCompletedEventArgs that InvokeAsync built for this call.
+        ''' </summary>
+        Private Sub OnremoveFromMyContactsOperationCompleted(ByVal arg As Object)
+            ' With no handler attached, the response and any error are dropped without notice.
+            If (Not (Me.removeFromMyContactsCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg, System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                ' Error and Cancelled are passed through unchanged, so handlers must check them
+                ' before reading the result.
+                RaiseEvent removeFromMyContactsCompleted(Me, New removeFromMyContactsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("search", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        Public Function search(<System.Xml.Serialization.XmlElementAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1")> ByVal SearchRequest As SearchRequest) As <System.Xml.Serialization.XmlElementAttribute("SearchResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> SearchResponse
+            ' The string must equal this method's name, because Invoke looks up the SOAP metadata
+            ' of the function by that name. Renaming the function without changing the string
+            ' fails at run time. The style is Bare and the XmlElement attribute gives no name, so
+            ' the parameter name SearchRequest becomes the body element name, and renaming the
+            ' parameter changes the message sent. Invoke throws a SoapException for a server fault
+            ' and a WebException for a network failure.
+            Dim results() As Object = Me.Invoke("search", New Object() {SearchRequest})
+            ' With the Bare style the reply body carries a single element, so only the first entry
+            ' of results holds the response.
+            Return CType(results(0),SearchResponse)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub searchAsync(ByVal SearchRequest As SearchRequest)
+            ' Passing Nothing as userState leaves no token for telling this call apart from other
+            ' pending calls or for cancelling it alone.
+            Me.searchAsync(SearchRequest, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub searchAsync(ByVal SearchRequest As SearchRequest, ByVal userState As Object)
+            ' The delegate is shared by every searchAsync call, and each call is kept apart by its
+            ' userState, not by a separate callback.
+            If (Me.searchOperationCompleted Is Nothing) Then
+                Me.searchOperationCompleted = AddressOf Me.OnsearchOperationCompleted
+            End If
+            ' searchCompleted is the only place a failure of this call appears, because nothing is
+            ' thrown back to the caller here.
+            Me.InvokeAsync("search", New Object() {SearchRequest}, Me.searchOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnsearchOperationCompleted(ByVal arg As Object)
+            ' No handler means the search result is discarded.
+            If (Not (Me.searchCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg, System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent searchCompleted(Me, New searchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("searchByEntityID", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        Public Function searchByEntityID(<System.Xml.Serialization.XmlElementAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1")> ByVal SearchByEntityIDRequest As SearchByEntityIDRequest) As <System.Xml.Serialization.XmlElementAttribute("SearchByEntityIDResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> SearchByEntityIDResponse
+            ' As with search, the name passed to Invoke and the parameter name
+            ' SearchByEntityIDRequest are both part of the wire contract.
+            Dim results() As Object = Me.Invoke("searchByEntityID", New Object() {SearchByEntityIDRequest})
+            ' Holds the single response element from the Bare reply.
+            Return CType(results(0),SearchByEntityIDResponse)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub searchByEntityIDAsync(ByVal SearchByEntityIDRequest As SearchByEntityIDRequest)
+            ' Sends with no userState, so completion cannot be matched to a specific request.
+            Me.searchByEntityIDAsync(SearchByEntityIDRequest, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub searchByEntityIDAsync(ByVal SearchByEntityIDRequest As SearchByEntityIDRequest, ByVal userState As Object)
+            ' Created once and reused for every later searchByEntityIDAsync call.
+            If (Me.searchByEntityIDOperationCompleted Is Nothing) Then
+                Me.searchByEntityIDOperationCompleted = AddressOf Me.OnsearchByEntityIDOperationCompleted
+            End If
+            ' Returns immediately, and the outcome arrives only in searchByEntityIDCompleted.
+            Me.InvokeAsync("searchByEntityID", New Object() {SearchByEntityIDRequest}, Me.searchByEntityIDOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnsearchByEntityIDOperationCompleted(ByVal arg As Object)
+            ' Without a subscriber, the result and any error are lost.
+            If (Not (Me.searchByEntityIDCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg, System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent searchByEntityIDCompleted(Me, New searchByEntityIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("searchByEmail", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        Public Function searchByEmail(<System.Xml.Serialization.XmlElementAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1")> ByVal SearchByEmailRequest As SearchByEmailRequest) As <System.Xml.Serialization.XmlElementAttribute("SearchByEmailResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> SearchByEmailResponse
+            ' The string "searchByEmail" must match this function's name for Invoke to find its
+            ' metadata. Server faults are thrown from here as SoapException.
+            Dim results() As Object = Me.Invoke("searchByEmail", New Object() {SearchByEmailRequest})
+            ' Holds the single response element from the Bare reply.
+            Return CType(results(0),SearchByEmailResponse)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub searchByEmailAsync(ByVal SearchByEmailRequest As SearchByEmailRequest)
+            ' No userState is supplied, so overlapping e-mail searches cannot be distinguished in
+            ' the completed event.
+            Me.searchByEmailAsync(SearchByEmailRequest, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub searchByEmailAsync(ByVal SearchByEmailRequest As SearchByEmailRequest, ByVal userState As Object)
+            ' The callback delegate is built once and then shared.
+            If (Me.searchByEmailOperationCompleted Is Nothing) Then
+                Me.searchByEmailOperationCompleted = AddressOf Me.OnsearchByEmailOperationCompleted
+            End If
+            ' Errors from this request surface as Error in searchByEmailCompleted, not as
+            ' exceptions here.
+            Me.InvokeAsync("searchByEmail", New Object() {SearchByEmailRequest}, Me.searchByEmailOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnsearchByEmailOperationCompleted(ByVal arg As Object)
+            ' If nothing subscribes, the reply is silently discarded.
+            If (Not (Me.searchByEmailCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg, System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent searchByEmailCompleted(Me, New searchByEmailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getEntityByEntityID", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        Public Function getEntityByEntityID(<System.Xml.Serialization.XmlArrayAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1"),  _
+         System.Xml.Serialization.XmlArrayItemAttribute("entityID", IsNullable:=false)> ByVal GetEntityByEntityIDRequest() As String) As <System.Xml.Serialization.XmlElementAttribute("GetEntityByEntityIDResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> GetEntityByEntityIDResponse
+            ' Unlike the other operations, this one sends a bare String array. It is written as
+            ' one wrapper element named after the parameter, with one entityID child per item.
+            ' Because IsNullable is false, Nothing items are left out and are not sent as nil
+            ' elements.
+            Dim results() As Object = Me.Invoke("getEntityByEntityID", New Object() {GetEntityByEntityIDRequest})
+            ' Holds the single response element, cast to GetEntityByEntityIDResponse.
+            Return CType(results(0),GetEntityByEntityIDResponse)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub getEntityByEntityIDAsync(ByVal GetEntityByEntityIDRequest() As String)
+            ' The array is passed on as is with no userState.
+            Me.getEntityByEntityIDAsync(GetEntityByEntityIDRequest, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub getEntityByEntityIDAsync(ByVal GetEntityByEntityIDRequest() As String, ByVal userState As Object)
+            ' The delegate is created lazily and reused for later lookups.
+            If (Me.getEntityByEntityIDOperationCompleted Is Nothing) Then
+                Me.getEntityByEntityIDOperationCompleted = AddressOf Me.OngetEntityByEntityIDOperationCompleted
+            End If
+            ' The array is wrapped in an Object array of one item, so it travels as a single body
+            ' element and is not spread over several parameters.
+            Me.InvokeAsync("getEntityByEntityID", New Object() {GetEntityByEntityIDRequest}, Me.getEntityByEntityIDOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OngetEntityByEntityIDOperationCompleted(ByVal arg As Object)
+            ' No handler means the lookup result and any error vanish.
+            If (Not (Me.getEntityByEntityIDCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg, System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent getEntityByEntityIDCompleted(Me, New getEntityByEntityIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
         End Sub
         
     End Class

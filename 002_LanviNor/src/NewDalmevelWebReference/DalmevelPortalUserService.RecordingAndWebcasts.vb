@@ -12,6 +12,34 @@ Namespace NewDalmevelWebReference
     Partial Public Class DalmevelPortalUserService
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getRecordingProfiles", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        Public Function getRecordingProfiles(<System.Xml.Serialization.XmlElementAttribute(Namespace:="http://portal.dalmevel.com/user/v1_1")> ByVal GetRecordingProfilesRequest As GetRecordingProfilesRequest) As <System.Xml.Serialization.XmlElementAttribute("GetRecordingProfilesResponse", Namespace:="http://portal.dalmevel.com/user/v1_1")> GetRecordingProfilesResponse
+            ' This call blocks the caller until the whole profile list is read into a
+            ' GetRecordingProfilesResponse.
+            Dim results() As Object = Me.Invoke("getRecordingProfiles", New Object() {GetRecordingProfilesRequest})
+            Return CType(results(0),GetRecordingProfilesResponse)
+        End Function
+        
+        Public Overloads Sub getRecordingProfilesAsync(ByVal GetRecordingProfilesRequest As GetRecordingProfilesRequest)
+            Me.getRecordingProfilesAsync(GetRecordingProfilesRequest, Nothing)
+        End Sub
+        
+        Public Overloads Sub getRecordingProfilesAsync(ByVal GetRecordingProfilesRequest As GetRecordingProfilesRequest, ByVal userState As Object)
+            If (Me.getRecordingProfilesOperationCompleted Is Nothing) Then
+                Me.getRecordingProfilesOperationCompleted = AddressOf Me.OngetRecordingProfilesOperationCompleted
+            End If
+            ' Only one getRecordingProfiles call may be pending without a distinct userState. The
+            ' list arrives through getRecordingProfilesCompleted.
+            Me.InvokeAsync("getRecordingProfiles", New Object() {GetRecordingProfilesRequest}, Me.getRecordingProfilesOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OngetRecordingProfilesOperationCompleted(ByVal arg As Object)
+            If (Not (Me.getRecordingProfilesCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent getRecordingProfilesCompleted(Me, New getRecordingProfilesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
         ''' <summary>
         ''' Every operation in this class follows one pattern: a blocking call, two background
         ''' overloads and a completion relay. The first attribute argument is sent as the SOAPAction
@@ -313,118 +341,6 @@ Namespace NewDalmevelWebReference
             If (Not (Me.getWebcastURLCompletedEvent) Is Nothing) Then
                 Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
                 RaiseEvent getWebcastURLCompleted(Me, New getWebcastURLCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getUserName", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
-        Public Function getUserName(<System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://portal.dalmevel.com/user/v1_1")> ByVal GetUserNameRequest As GetUserNameRequest) As <System.Xml.Serialization.XmlElementAttribute("GetUserNameResponse", [Namespace]:="http://portal.dalmevel.com/user/v1_1")> GetUserNameResponse
-            Dim results() As Object = Me.Invoke("getUserName", New Object() {GetUserNameRequest})
-            Return CType(results(0),GetUserNameResponse)
-        End Function
-        
-        '''<remarks/>
-        Public Overloads Sub getUserNameAsync(ByVal GetUserNameRequest As GetUserNameRequest)
-            Me.getUserNameAsync(GetUserNameRequest, Nothing)
-        End Sub
-        
-        '''<remarks/>
-        Public Overloads Sub getUserNameAsync(ByVal GetUserNameRequest As GetUserNameRequest, ByVal userState As Object)
-            If (Me.getUserNameOperationCompleted Is Nothing) Then
-                Me.getUserNameOperationCompleted = AddressOf Me.OngetUserNameOperationCompleted
-            End If
-            Me.InvokeAsync("getUserName", New Object() {GetUserNameRequest}, Me.getUserNameOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OngetUserNameOperationCompleted(ByVal arg As Object)
-            If (Not (Me.getUserNameCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent getUserNameCompleted(Me, New getUserNameCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getEntityByRoomKey", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
-        Public Function getEntityByRoomKey(<System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://portal.dalmevel.com/user/v1_1")> ByVal GetEntityByRoomKeyRequest As GetEntityByRoomKeyRequest) As <System.Xml.Serialization.XmlElementAttribute("GetEntityByRoomKeyResponse", [Namespace]:="http://portal.dalmevel.com/user/v1_1")> GetEntityByRoomKeyResponse
-            Dim results() As Object = Me.Invoke("getEntityByRoomKey", New Object() {GetEntityByRoomKeyRequest})
-            Return CType(results(0),GetEntityByRoomKeyResponse)
-        End Function
-        
-        '''<remarks/>
-        Public Overloads Sub getEntityByRoomKeyAsync(ByVal GetEntityByRoomKeyRequest As GetEntityByRoomKeyRequest)
-            Me.getEntityByRoomKeyAsync(GetEntityByRoomKeyRequest, Nothing)
-        End Sub
-        
-        '''<remarks/>
-        Public Overloads Sub getEntityByRoomKeyAsync(ByVal GetEntityByRoomKeyRequest As GetEntityByRoomKeyRequest, ByVal userState As Object)
-            If (Me.getEntityByRoomKeyOperationCompleted Is Nothing) Then
-                Me.getEntityByRoomKeyOperationCompleted = AddressOf Me.OngetEntityByRoomKeyOperationCompleted
-            End If
-            Me.InvokeAsync("getEntityByRoomKey", New Object() {GetEntityByRoomKeyRequest}, Me.getEntityByRoomKeyOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OngetEntityByRoomKeyOperationCompleted(ByVal arg As Object)
-            If (Not (Me.getEntityByRoomKeyCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent getEntityByRoomKeyCompleted(Me, New getEntityByRoomKeyCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getInviteContent", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
-        Public Function getInviteContent(<System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://portal.dalmevel.com/user/v1_1")> ByVal GetInviteContentRequest As GetInviteContentRequest) As <System.Xml.Serialization.XmlElementAttribute("GetInviteContentResponse", [Namespace]:="http://portal.dalmevel.com/user/v1_1")> GetInviteContentResponse
-            Dim results() As Object = Me.Invoke("getInviteContent", New Object() {GetInviteContentRequest})
-            Return CType(results(0),GetInviteContentResponse)
-        End Function
-        
-        '''<remarks/>
-        Public Overloads Sub getInviteContentAsync(ByVal GetInviteContentRequest As GetInviteContentRequest)
-            Me.getInviteContentAsync(GetInviteContentRequest, Nothing)
-        End Sub
-        
-        '''<remarks/>
-        Public Overloads Sub getInviteContentAsync(ByVal GetInviteContentRequest As GetInviteContentRequest, ByVal userState As Object)
-            If (Me.getInviteContentOperationCompleted Is Nothing) Then
-                Me.getInviteContentOperationCompleted = AddressOf Me.OngetInviteContentOperationCompleted
-            End If
-            Me.InvokeAsync("getInviteContent", New Object() {GetInviteContentRequest}, Me.getInviteContentOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OngetInviteContentOperationCompleted(ByVal arg As Object)
-            If (Not (Me.getInviteContentCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent getInviteContentCompleted(Me, New getInviteContentCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
-        ''' <summary>
-        ''' Unlike the other operations, this request is typed Object, so the compiler does not
-        ''' check what is passed. The serializer writes whatever object arrives under the
-        ''' GetRoomProfilesRequest element. A type the serializer was not told about fails at run
-        ''' time, not at compile time.
-        ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getRoomProfiles", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
-        Public Function getRoomProfiles(<System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://portal.dalmevel.com/user/v1_1")> ByVal GetRoomProfilesRequest As Object) As <System.Xml.Serialization.XmlElementAttribute("GetRoomProfilesResponse", [Namespace]:="http://portal.dalmevel.com/user/v1_1")> GetRoomProfilesResponse
-            ' The same lookup rule applies here as in the other operations: this string must match
-            ' the method name getRoomProfiles exactly.
-            Dim results() As Object = Me.Invoke("getRoomProfiles", New Object() {GetRoomProfilesRequest})
-            Return CType(results(0),GetRoomProfilesResponse)
-        End Function
-        
-        '''<remarks/>
-        Public Overloads Sub getRoomProfilesAsync(ByVal GetRoomProfilesRequest As Object)
-            Me.getRoomProfilesAsync(GetRoomProfilesRequest, Nothing)
-        End Sub
-        
-        '''<remarks/>
-        Public Overloads Sub getRoomProfilesAsync(ByVal GetRoomProfilesRequest As Object, ByVal userState As Object)
-            If (Me.getRoomProfilesOperationCompleted Is Nothing) Then
-                Me.getRoomProfilesOperationCompleted = AddressOf Me.OngetRoomProfilesOperationCompleted
-            End If
-            Me.InvokeAsync("getRoomProfiles", New Object() {GetRoomProfilesRequest}, Me.getRoomProfilesOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OngetRoomProfilesOperationCompleted(ByVal arg As Object)
-            If (Not (Me.getRoomProfilesCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent getRoomProfilesCompleted(Me, New getRoomProfilesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
             End If
         End Sub
         

@@ -10,6 +10,466 @@ Imports System.Xml.Serialization
 
 Namespace NewDalmevelWebReference
     
+    ''' <summary>
+    ''' These event argument types sit in LanviNor.NewDalmevelWebReference, the namespace of the
+    ''' data types in the files beside this one. DesignerCategory "code" keeps Visual Studio from
+    ''' opening a designer for these classes.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class logInCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        ''' <summary>
+        ''' Friend, so only code in this assembly can build these arguments. The results array is
+        ''' kept by reference and is not copied.
+        ''' </summary>
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Every read of this property repeats the error check, so reading it twice on a failed
+        ''' call throws twice.
+        ''' </summary>
+        Public ReadOnly Property Result() As LogInResponse
+            Get
+                ' This throws before any cast when the call failed or was cancelled. A failed call
+                ' surfaces as a TargetInvocationException that wraps Error, and a cancelled one as
+                ' an InvalidOperationException. Handlers should test Error and Cancelled before
+                ' reading Result.
+                Me.RaiseExceptionIfNecessary
+                ' The call's return value sits in the first slot of results. CType passes Nothing
+                ' through, but an object of another type there throws InvalidCastException.
+                Return CType(Me.results(0),LogInResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous linkEndpoint call. Result follows the same rules as in
+    ''' logInCompletedEventArgs.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class linkEndpointCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As LinkEndpointResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),LinkEndpointResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous logOut call. Result throws on error or cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class logOutCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As LogOutResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),LogOutResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous myEndpointStatus call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class myEndpointStatusCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As MyEndpointStatusResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),MyEndpointStatusResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous searchMyContacts call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class searchMyContactsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As SearchMyContactsResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),SearchMyContactsResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous addToMyContacts call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class addToMyContactsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As AddToMyContactsResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),AddToMyContactsResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous removeFromMyContacts call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class removeFromMyContactsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As RemoveFromMyContactsResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),RemoveFromMyContactsResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous search call. Result throws on error or cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class searchCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As SearchResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),SearchResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous searchByEntityID call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class searchByEntityIDCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As SearchByEntityIDResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),SearchByEntityIDResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous searchByEmail call. Result throws on error or cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class searchByEmailCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As SearchByEmailResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),SearchByEmailResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous getEntityByEntityID call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getEntityByEntityIDCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As GetEntityByEntityIDResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),GetEntityByEntityIDResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous inviteToConference call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class inviteToConferenceCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As InviteToConferenceResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),InviteToConferenceResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous cancelOutboundCall call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class cancelOutboundCallCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As CancelOutboundCallResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),CancelOutboundCallResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous joinConference call. Result throws on error or cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class joinConferenceCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As JoinConferenceResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),JoinConferenceResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous joinIPCConference call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class joinIPCConferenceCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As JoinIPCConferenceResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),JoinIPCConferenceResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous directCall call. Result throws on error or cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class directCallCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As DirectCallResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),DirectCallResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous getParticipants call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getParticipantsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As GetParticipantsResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),GetParticipantsResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Event data for the asynchronous leaveConference call. Result throws on error or
+    ''' cancellation.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class leaveConferenceCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As LeaveConferenceResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),LeaveConferenceResponse)
+            End Get
+        End Property
+    End Class
+    
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -1101,6 +1561,403 @@ Namespace NewDalmevelWebReference
                 Me.RaiseExceptionIfNecessary
                 ' Only element 0 is read, and it must be a GenerateAuthTokenResponse or Nothing.
                 Return CType(Me.results(0),GenerateAuthTokenResponse)
+            End Get
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Completion arguments for the asynchronous createScheduledRoom call. Each class below repeats
+    ''' this shape for one operation and differs only in the type Result casts to.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class createScheduledRoomCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        ''' <summary>
+        ''' Holds the call's return values. Only element 0, the single return value, is ever read.
+        ''' </summary>
+        Private results() As Object
+        
+        ''' <summary>
+        ''' Friend, so only code in this assembly creates these. Handlers of the completed event
+        ''' only read them.
+        ''' </summary>
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            ' The array is kept by reference, not copied, so changes the creator makes afterwards
+            ' show through Result.
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As CreateScheduledRoomResponse
+            Get
+                ' Throws if the call was cancelled or failed, with Error as the InnerException.
+                ' Check Cancelled and Error before reading Result.
+                Me.RaiseExceptionIfNecessary
+                ' CType throws InvalidCastException if element 0 holds another type. A Nothing
+                ' element comes back as Nothing.
+                Return CType(Me.results(0),CreateScheduledRoomResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for getPortalFeatures. Unlike the single-object results, Result here is
+    ''' an array.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getPortalFeaturesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            ' Passes Error, Cancelled and UserState to the base class, which keeps them for
+            ' RaiseExceptionIfNecessary.
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As PortalFeature()
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' A Nothing element gives a Nothing array, not an empty one, so test for Nothing
+                ' before looping.
+                Return CType(Me.results(0),PortalFeature())
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for getActiveSessions, returning one GetActiveSessionsResponse.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getActiveSessionsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As GetActiveSessionsResponse
+            Get
+                ' Like every Result here, this throws after a failed or cancelled call rather than
+                ' returning Nothing.
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),GetActiveSessionsResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for logoutAllOtherSessions.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class logoutAllOtherSessionsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As LogoutAllOtherSessionsResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' The cast target must match the element the creator put in slot 0. A mismatch
+                ' only shows up here, at read time.
+                Return CType(Me.results(0),LogoutAllOtherSessionsResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for disconnectConferenceAll.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class disconnectConferenceAllCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As disconnectConferenceAllResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),disconnectConferenceAllResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for muteAudioServerAll. The three mute classes that follow differ only
+    ''' in their response type.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class muteAudioServerAllCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As muteAudioServerAllResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),muteAudioServerAllResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for muteAudioClientAll.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class muteAudioClientAllCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As muteAudioClientAllResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),muteAudioClientAllResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for muteVideoServerAll.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class muteVideoServerAllCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As muteVideoServerAllResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),muteVideoServerAllResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for muteVideoClientAll.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class muteVideoClientAllCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As muteVideoClientAllResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),muteVideoClientAllResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for getOnetimeAccessUrl, returning an OnetimeAccessResponse.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getOnetimeAccessUrlCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As OnetimeAccessResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' Element 0 may be Nothing even when Error is empty, and the cast passes it
+                ' through unchanged.
+                Return CType(Me.results(0),OnetimeAccessResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for getRoomAccessOptions. Result is an array, as in getPortalFeatures.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getRoomAccessOptionsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As RoomAccessOption()
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' Nothing when element 0 is Nothing, so callers must test before taking Length or
+                ' looping.
+                Return CType(Me.results(0),RoomAccessOption())
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for getPortalPrefix.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getPortalPrefixCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As PortalPrefixResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' Element 0 is read without a bounds check, so an empty results array throws
+                ' IndexOutOfRangeException here.
+                Return CType(Me.results(0),PortalPrefixResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for getLoginAndWelcomeBanner.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getLoginAndWelcomeBannerCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As getLoginAndWelcomeBannerResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' UserState, passed in the constructor, lets a handler match this result to the
+                ' call that started it.
+                Return CType(Me.results(0),getLoginAndWelcomeBannerResponse)
+            End Get
+        End Property
+    End Class
+    
+    
+    ''' <summary>
+    ''' Completion arguments for getUserAccountType.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getUserAccountTypeCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As getUserAccountTypeResponse
+            Get
+                ' Reading Result twice repeats the check and the cast. The stored array is never
+                ' cleared.
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),getUserAccountTypeResponse)
             End Get
         End Property
     End Class

@@ -9,6 +9,278 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 Namespace NewDalmevelWebReference
+
+    ''' <summary>
+    ''' This is the invite request. conferenceID is not nullable and is left out when Nothing. Item
+    ''' must be paired with ItemElementName.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
+    Public Class InviteToConferenceRequest
+
+        Private conferenceIDField As String
+
+        Private itemField As String
+
+        ''' <summary>
+        ''' This field starts at the enum's zero value, so a new request already names one of the
+        ''' two elements before anything is set.
+        ''' </summary>
+        Private itemElementNameField As ItemChoiceType
+
+        Private moderatorPINField As String
+
+        Public Property conferenceID() As String
+            Get
+                Return Me.conferenceIDField
+            End Get
+            Set
+                Me.conferenceIDField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Item holds one string that becomes exactly one element, either entityID or invite,
+        ''' picked by ItemElementName. The two never appear together in one request. After a read,
+        ''' ItemElementName tells which of the two arrived.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("entityID", GetType(String)),  _
+         System.Xml.Serialization.XmlElementAttribute("invite", GetType(String)),  _
+         System.Xml.Serialization.XmlChoiceIdentifierAttribute("ItemElementName")>  _
+        Public Property Item() As String
+            Get
+                Return Me.itemField
+            End Get
+            Set
+                Me.itemField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' ItemElementName is never written as an element of its own. It tells XmlSerializer
+        ''' whether Item goes out as entityID or as invite. Its default is the enum member whose
+        ''' value is 0, so set it every time Item is set; otherwise the string is sent under
+        ''' whatever name that member stands for.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ItemElementName() As ItemChoiceType
+            Get
+                Return Me.itemElementNameField
+            End Get
+            Set
+                Me.itemElementNameField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' moderatorPIN is nillable, so Nothing goes out as xsi:nil rather than being left out.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public Property moderatorPIN() As String
+            Get
+                Return Me.moderatorPINField
+            End Get
+            Set
+                Me.moderatorPINField = value
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' This is the reply to an invitation. OK is Nothing when no OK element comes back.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
+    Public Class InviteToConferenceResponse
+
+        Private okField As OK
+
+        Public Property OK() As OK
+            Get
+                Return Me.okField
+            End Get
+            Set
+                Me.okField = value
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' Cancelling an outbound call names the conference and the entity. Both are left out when
+    ''' Nothing, while moderatorPIN is sent as xsi:nil.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
+    Public Class CancelOutboundCallRequest
+
+        Private conferenceIDField As String
+
+        Private entityIDField As String
+
+        Private moderatorPINField As String
+
+        Public Property conferenceID() As String
+            Get
+                Return Me.conferenceIDField
+            End Get
+            Set
+                Me.conferenceIDField = value
+            End Set
+        End Property
+
+        Public Property entityID() As String
+            Get
+                Return Me.entityIDField
+            End Get
+            Set
+                Me.entityIDField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' As in the invite request, a Nothing moderatorPIN is sent as xsi:nil.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public Property moderatorPIN() As String
+            Get
+                Return Me.moderatorPINField
+            End Get
+            Set
+                Me.moderatorPINField = value
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' This is the reply to the cancel request. OK is Nothing when no OK element comes back.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
+    Public Class CancelOutboundCallResponse
+
+        Private okField As OK
+
+        Public Property OK() As OK
+            Get
+                Return Me.okField
+            End Get
+            Set
+                Me.okField = value
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' This is the request to join a room. It identifies the room through the Item choice, with PIN
+    ''' and referenceNumber as nillable extras.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
+    Public Class JoinConferenceRequest
+
+        Private itemField As String
+
+        ''' <summary>
+        ''' Like the invite request, this starts at the enum's zero value until it is set.
+        ''' </summary>
+        Private itemElementNameField As ItemChoiceType1
+
+        Private pINField As String
+
+        Private referenceNumberField As String
+
+        ''' <summary>
+        ''' This uses the same choice pattern as the invite request. Item is written as either
+        ''' conferenceID or extension, depending on ItemElementName, and only one of them is sent.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("conferenceID", GetType(String)),  _
+         System.Xml.Serialization.XmlChoiceIdentifierAttribute("ItemElementName"),  _
+         System.Xml.Serialization.XmlElementAttribute("extension", GetType(String))>  _
+        Public Property Item() As String
+            Get
+                Return Me.itemField
+            End Get
+            Set
+                Me.itemField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' This is ItemChoiceType1, a different enum from the ItemChoiceType used by the invite
+        ''' request. Set it together with Item. Left at its default, the value goes out under
+        ''' whatever element name the zero member stands for.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ItemElementName() As ItemChoiceType1
+            Get
+                Return Me.itemElementNameField
+            End Get
+            Set
+                Me.itemElementNameField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' PIN and referenceNumber both send xsi:nil when Nothing, so the elements are always
+        ''' present in the request.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public Property PIN() As String
+            Get
+                Return Me.pINField
+            End Get
+            Set
+                Me.pINField = value
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public Property referenceNumber() As String
+            Get
+                Return Me.referenceNumberField
+            End Get
+            Set
+                Me.referenceNumberField = value
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' This is the reply to joining. OK is Nothing when no OK element comes back.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
+    Public Class JoinConferenceResponse
+
+        Private okField As OK
+
+        Public Property OK() As OK
+            Get
+                Return Me.okField
+            End Get
+            Set
+                Me.okField = value
+            End Set
+        End Property
+    End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
      System.SerializableAttribute(),  _
@@ -690,673 +962,6 @@ Namespace NewDalmevelWebReference
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
     Partial Public Class StopVideoResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class MyAccountRequest
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class MyAccountResponse
-        
-        ''' <summary>
-        ''' This is the caller's own account, returned as a single Entity. It is Nothing if the
-        ''' element is missing.
-        ''' </summary>
-        Private entityField As Entity
-        
-        Public Property Entity() As Entity
-            Get
-                Return Me.entityField
-            End Get
-            Set
-                Me.entityField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class CreateRoomURLRequest
-        
-        ''' <summary>
-        ''' Create and remove for room URLs and room PINs all identify the room by roomID only. A
-        ''' Nothing roomID leaves the element out instead of sending it as nil.
-        ''' </summary>
-        Private roomIDField As String
-        
-        Public Property roomID() As String
-            Get
-                Return Me.roomIDField
-            End Get
-            Set
-                Me.roomIDField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class CreateRoomURLResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class RemoveRoomURLRequest
-        
-        Private roomIDField As String
-        
-        Public Property roomID() As String
-            Get
-                Return Me.roomIDField
-            End Get
-            Set
-                Me.roomIDField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class RemoveRoomURLResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class CreateRoomPINRequest
-        
-        Private roomIDField As String
-        
-        Private pINField As String
-        
-        Public Property roomID() As String
-            Get
-                Return Me.roomIDField
-            End Get
-            Set
-                Me.roomIDField = value
-            End Set
-        End Property
-        
-        ''' <summary>
-        ''' This element is not nullable. A Nothing PIN leaves out the PIN element, whereas the
-        ''' nullable PIN in JoinIPCConferenceRequest would be sent as nil.
-        ''' </summary>
-        Public Property PIN() As String
-            Get
-                Return Me.pINField
-            End Get
-            Set
-                Me.pINField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class CreateRoomPINResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class RemoveRoomPINRequest
-        
-        Private roomIDField As String
-        
-        Public Property roomID() As String
-            Get
-                Return Me.roomIDField
-            End Get
-            Set
-                Me.roomIDField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class RemoveRoomPINResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class CreateRoomRequest
-        
-        ''' <summary>
-        ''' Request to create a room from a name and an extension. Either is left out of the message
-        ''' when Nothing. The reply returns the new room as an Entity.
-        ''' </summary>
-        Private nameField As String
-        
-        Private extensionField As String
-        
-        Public Property name() As String
-            Get
-                Return Me.nameField
-            End Get
-            Set
-                Me.nameField = value
-            End Set
-        End Property
-        
-        ''' <summary>
-        ''' The brackets only escape the identifier and do not become part of the element name. It
-        ''' is written as extension.
-        ''' </summary>
-        Public Property [extension]() As String
-            Get
-                Return Me.extensionField
-            End Get
-            Set
-                Me.extensionField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class CreateRoomResponse
-        
-        ''' <summary>
-        ''' This is Nothing when the reply holds no Entity element. Check it before reading the new
-        ''' room's details.
-        ''' </summary>
-        Private entityField As Entity
-        
-        Public Property Entity() As Entity
-            Get
-                Return Me.entityField
-            End Get
-            Set
-                Me.entityField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class DeleteRoomRequest
-        
-        Private roomIDField As String
-        
-        Public Property roomID() As String
-            Get
-                Return Me.roomIDField
-            End Get
-            Set
-                Me.roomIDField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class DeleteRoomResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class UpdatePasswordRequest
-        
-        ''' <summary>
-        ''' The password travels as element text in the message body. Anything that logs or dumps
-        ''' request objects will include it.
-        ''' </summary>
-        Private passwordField As String
-        
-        Public Property password() As String
-            Get
-                Return Me.passwordField
-            End Get
-            Set
-                Me.passwordField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class UpdatePasswordResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class UpdateLanguageRequest
-        
-        ''' <summary>
-        ''' The property has the same name as its type, Language. The element is written under that
-        ''' name.
-        ''' </summary>
-        Private languageField As Language
-        
-        Public Property Language() As Language
-            Get
-                Return Me.languageField
-            End Get
-            Set
-                Me.languageField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class UpdateLanguageResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class LockRoomRequest
-        
-        ''' <summary>
-        ''' Lock and unlock share this shape: a room ID plus an optional moderator PIN, which is
-        ''' sent as nil when Nothing.
-        ''' </summary>
-        Private roomIDField As String
-        
-        Private moderatorPINField As String
-        
-        Public Property roomID() As String
-            Get
-                Return Me.roomIDField
-            End Get
-            Set
-                Me.roomIDField = value
-            End Set
-        End Property
-        
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public Property moderatorPIN() As String
-            Get
-                Return Me.moderatorPINField
-            End Get
-            Set
-                Me.moderatorPINField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class LockRoomResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class UnlockRoomRequest
-        
-        ''' <summary>
-        ''' This has the same layout as LockRoomRequest. Keep the two in step, because each class
-        ''' maps its own element independently.
-        ''' </summary>
-        Private roomIDField As String
-        
-        Private moderatorPINField As String
-        
-        Public Property roomID() As String
-            Get
-                Return Me.roomIDField
-            End Get
-            Set
-                Me.roomIDField = value
-            End Set
-        End Property
-        
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public Property moderatorPIN() As String
-            Get
-                Return Me.moderatorPINField
-            End Get
-            Set
-                Me.moderatorPINField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class UnlockRoomResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class SetMemberModeRequest
-        
-        ''' <summary>
-        ''' The property and element share the name MemberMode with their type. This request carries
-        ''' nothing else.
-        ''' </summary>
-        Private memberModeField As MemberMode
-        
-        Public Property MemberMode() As MemberMode
-            Get
-                Return Me.memberModeField
-            End Get
-            Set
-                Me.memberModeField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class SetMemberModeResponse
-        
-        Private okField As OK
-        
-        Public Property OK() As OK
-            Get
-                Return Me.okField
-            End Get
-            Set
-                Me.okField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class GetRecordingProfilesRequest
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class GetRecordingProfilesResponse
-        
-        Private totalField As Integer
-        
-        Private recorderField() As Recorder
-        
-        ''' <summary>
-        ''' Like GetParticipantsResponse.total, this count comes from its own element. It can differ
-        ''' from recorder.Length, which also counts nil entries.
-        ''' </summary>
-        Public Property total() As Integer
-            Get
-                Return Me.totalField
-            End Get
-            Set
-                Me.totalField = value
-            End Set
-        End Property
-        
-        ''' <summary>
-        ''' The recorder elements repeat without a wrapper, and IsNullable lets single items be nil.
-        ''' Expect Nothing entries inside the array as well as a Nothing array when no recorder
-        ''' elements arrive.
-        ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute("recorder", IsNullable:=true)>  _
-        Public Property recorder() As Recorder()
-            Get
-                Return Me.recorderField
-            End Get
-            Set
-                Me.recorderField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class StartRecordingRequest
-        
-        ''' <summary>
-        ''' Request to start recording a conference. conferenceID and recorderPrefix are left out of
-        ''' the message when Nothing. moderatorPIN is sent as nil instead, and webcast is always
-        ''' present.
-        ''' </summary>
-        Private conferenceIDField As String
-        
-        Private recorderPrefixField As String
-        
-        Private webcastField As Boolean
-        
-        Private moderatorPINField As String
-        
-        Public Property conferenceID() As String
-            Get
-                Return Me.conferenceIDField
-            End Get
-            Set
-                Me.conferenceIDField = value
-            End Set
-        End Property
-        
-        ''' <summary>
-        ''' recorderPrefix is a plain string with no IsNullable, so Nothing omits the element.
-        ''' </summary>
-        Public Property recorderPrefix() As String
-            Get
-                Return Me.recorderPrefixField
-            End Get
-            Set
-                Me.recorderPrefixField = value
-            End Set
-        End Property
-        
-        ''' <summary>
-        ''' This is a plain Boolean with no Specified companion, so the element is always sent.
-        ''' Leaving it unset sends False, not an omitted value.
-        ''' </summary>
-        Public Property webcast() As Boolean
-            Get
-                Return Me.webcastField
-            End Get
-            Set
-                Me.webcastField = value
-            End Set
-        End Property
-        
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public Property moderatorPIN() As String
-            Get
-                Return Me.moderatorPINField
-            End Get
-            Set
-                Me.moderatorPINField = value
-            End Set
-        End Property
-    End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1015"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://portal.dalmevel.com/user/v1_1")>  _
-    Partial Public Class StartRecordingResponse
         
         Private okField As OK
         
