@@ -17,7 +17,7 @@ namespace CheckOutlookRunning
 
             // Process names are matched without the ".exe" extension. The loop checks again after
             // each Retry, so it ends only when both are closed.
-            while ((Process.GetProcessesByName("outlook").Length > 0 || Process.GetProcessesByName("winword").Length > 0))
+            while (Process.GetProcessesByName("outlook").Length > 0 || Process.GetProcessesByName("winword").Length > 0)
             {
                 // The commit step cannot be cancelled, so it only warns and leaves the loop.
                 // Installation then continues with exit code 0 even while the programs are still
